@@ -1,0 +1,13 @@
+Namespace TriangleTrig
+
+
+Public Enum MathRule
+    ''' <summary>
+    ''' Makes TriangleService throw.
+    ''' </summary>
+    None
+    Sine
+    Cosine
+    Area
+End Enum
+End Namespace
