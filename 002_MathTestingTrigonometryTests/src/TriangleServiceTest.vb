@@ -11,7 +11,7 @@ Imports NUnit.Framework
 <TestFixture()> _
 Public Class TriangleServiceTest
 
-    Public Sub _
+    <Test()> Public Sub _
     Measurements_Creates_No_Triangle()
         ' Starts unequal to the expected message, so the assertion also fails when no
         ' exception is thrown.

@@ -497,6 +497,37 @@ namespace TrigMath.Trigonometry
             return solvedTriangle;
         }
 
+        /// <summary>
+        /// The shared two-solution SSA routine. Slot 0 holds the triangle with the acute angle C,
+        /// slot 1 the one with its supplement, or an empty Triangle where that leaves no room for
+        /// angle B.
+        /// </summary>
+        public static Triangle[] SolveTriangle_SSA(double sideA, double sideC, double degreesA)
+        {
+            double sinC = sideC * SineTheorem.Sin(degreesA) / sideA;
+
+            if (!IsTriangle(sinC))
+                throw new System.Exception("No triangle exists for these measurements.");
+
+            double angleC1 = SineTheorem.CalcDegrees_C(sideC, sideA, degreesA);
+            double angleB1 = CalcMissingDegree(degreesA, angleC1);
+            double sideB1 = SineTheorem.CalcLngthSide_B(sideA, angleB1, degreesA);
+            Triangle solvedTriangle1 = new Triangle(sideA, sideB1, sideC, degreesA, angleB1, angleC1);
+
+            Triangle solvedTriangle2 = new Triangle();
+            double angleC2 = CalcSupplementaryDegrees(angleC1);
+
+            if (!SumOfTwoAnglesExceed180Degrees(degreesA, angleC2))
+            {
+                double angleB2 = CalcMissingDegree(degreesA, angleC2);
+                double sideB2 = SineTheorem.CalcLngthSide_B(sideA, angleB2, degreesA);
+                solvedTriangle2 = new Triangle(sideA, sideB2, sideC, degreesA, angleB2, angleC2);
+            }
+
+            Triangle[] solvedTriangleArray = { solvedTriangle1, solvedTriangle2 };
+            return solvedTriangleArray;
+        }
+
         private static bool IsTriangle(double sin)
         {
             if ((sin >= -1) && (sin <= 1))
