@@ -19,5 +19,10 @@ Public Interface ISolution(Of T)
     ''' </summary>
     ''' <returns>True if empty, otherwise false.</returns>
     Function IsEmpty() As Boolean
+
+    ''' <summary>
+    ''' Gets a list of solutions.
+    ''' </summary>
+    ReadOnly Property Items() As IEnumerable(Of T)
 End Interface
 End Namespace

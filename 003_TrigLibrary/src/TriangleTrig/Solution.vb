@@ -17,7 +17,7 @@ Public Class Solution
     ''' <returns>Allows the user to iterate through the list of solutions.</returns>
     ''' <remarks>Avoid adding items directly to the list.  Instead use the 
     ''' Attach method.</remarks>
-    Public ReadOnly Property Items() As IEnumerable(Of ITriangle)
+    Public ReadOnly Property Items() As IEnumerable(Of ITriangle) Implements ISolution(Of ITriangle).Items
         Get
             ' Returns the list itself, so a held reference reflects later Clear and Attach calls.
             Return _answers

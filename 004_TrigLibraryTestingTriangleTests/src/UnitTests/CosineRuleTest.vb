@@ -31,7 +31,7 @@ Public Class CosineRuleTest
         Dim angles() As Double = {6, 60, 5}
         'Act
         AddHandler _cosineSolutionHelper.SolvingShape, AddressOf SolutionEventHandler
-        _cosineSolutionHelper.SolveShape(Theorem.CosineRule, RequestParameters.SAS_CAB, angles)
+        _cosineSolutionHelper.SolveShape(Theorem.SideAngleSide, RequestParameters.CAB, angles)
         'Assert
         Assert.AreEqual(expectedSolution.Items, _eventSolution.Items)
         ' Two sides and the included angle fix one triangle, so exactly one item is expected.
@@ -45,7 +45,7 @@ Public Class CosineRuleTest
         Dim angles() As Double = {6, 60, 5}
         'Act
         AddHandler _cosineSolutionHelper.SolvingShape, AddressOf SolutionEventHandler
-        _cosineSolutionHelper.SolveShape(Theorem.Pythagorean, RequestParameters.SAS_ABC, angles)
+        _cosineSolutionHelper.SolveShape(Theorem.SideSideSide, RequestParameters.ABC, angles)
         'Assert
         Assert.AreEqual(expectedSolution.Items, _eventSolution.Items)
         Assert.That(_eventSolution.Items.Count, [Is].EqualTo(1))
@@ -108,7 +108,7 @@ Public Class CosineRuleTest
         expectedSolution.Attach(New Triangle(5.56776, 5, 6, 60, 51.0517, 68.9483))
         Dim solution As ISolution(Of ITriangle)
         'Act
-        solution = _cosineLaw.SolveTriangle_SAS(6, 60, 5, RequestParameters.SAS_CAB)
+        solution = _cosineLaw.SolveTriangle_SAS(6, 60, 5, RequestParameters.CAB)
         'Assert
         Assert.AreEqual(expectedSolution.Items, solution.Items)
         Assert.That(solution.Items.Count, [Is].EqualTo(1))
@@ -123,7 +123,7 @@ Public Class CosineRuleTest
         expectedSolution.Attach(New Triangle(6, 5.56776, 5, 68.9483, 60, 51.0517))
         Dim solution As ISolution(Of ITriangle)
         'Act
-        solution = _cosineLaw.SolveTriangle_SAS(6, 60, 5, RequestParameters.SAS_ABC)
+        solution = _cosineLaw.SolveTriangle_SAS(6, 60, 5, RequestParameters.ABC)
         'Assert
         Assert.AreEqual(expectedSolution.Items, solution.Items)
         Assert.That(solution.Items.Count, [Is].EqualTo(1))
@@ -137,7 +137,7 @@ Public Class CosineRuleTest
         expectedSolution.Attach(New Triangle(5, 6, 5.56776, 51.0517, 68.9483, 60))
         Dim solution As ISolution(Of ITriangle)
         'Act
-        solution = _cosineLaw.SolveTriangle_SAS(6, 60, 5, RequestParameters.SAS_BCA)
+        solution = _cosineLaw.SolveTriangle_SAS(6, 60, 5, RequestParameters.BCA)
         'Assert
         Assert.AreEqual(expectedSolution.Items, solution.Items)
         Assert.That(solution.Items.Count, [Is].EqualTo(1))

@@ -15,7 +15,7 @@ Public Class RequestTest
         'Arrange
         Dim myGivens() As Double = {60, 60, 60}
         'Act
-        Dim request As IRequest = New Request(MathRule.Triangle, Theorem.SineRule, RequestParameters.SAS_BCA, myGivens)
+        Dim request As IRequest = New Request(MathRule.Sine, Theorem.SideSideAngle, RequestParameters.BCA, myGivens)
         'Assert
         Assert.IsInstanceOf(Of IRequest)(request)
     End Sub

@@ -45,7 +45,7 @@ Public Class SineRuleTest
         v(2) = 30
         Dim request = Substitute.For(Of Interfaces.IRequest)()
 
-        request.Theorem.Returns(Theorem.SSA_Theorem)
+        request.Theorem.Returns(Theorem.SideSideAngle)
         request.TriangleProperties.Returns(RequestParameters.BAB)
         request.KnownValues.Returns(v)
 
@@ -72,7 +72,7 @@ Public Class SineRuleTest
 
         Dim request = Substitute.For(Of Interfaces.IRequest)()
 
-        request.Theorem.Returns(Theorem.SAA_Theorem)
+        request.Theorem.Returns(Theorem.SideAngleAngle)
         Dim v(2) As Double
         v(0) = 6
         v(1) = 16.559

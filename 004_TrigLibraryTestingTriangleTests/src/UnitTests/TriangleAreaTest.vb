@@ -18,7 +18,7 @@ Namespace UnitTests
 
             Dim triangleArea As ITriangleArea = New TriangleArea()
             AddHandler triangleArea.SolvingTriangleArea, AddressOf TrianglePropertiesEventHandler
-            triangleArea.SolveArea(Theorem.CosineTheorem, knownValues)
+            triangleArea.SolveArea(Theorem.SideAngleSide, knownValues)
 
             ' Exact Double comparison, so expected must carry the same rounding as the answer the
             ' event reports.
@@ -35,7 +35,7 @@ Namespace UnitTests
 
             Dim triangleArea As ITriangleArea = New TriangleArea()
             AddHandler triangleArea.SolvingTriangleArea, AddressOf TrianglePropertiesEventHandler
-            triangleArea.SolveArea(Theorem.SineTheorem, knownValues)
+            triangleArea.SolveArea(Theorem.SideAngleAngle, knownValues)
 
             Dim answer = _answer
 
@@ -50,7 +50,7 @@ Namespace UnitTests
 
             Dim triangle = New TriangleArea()
             AddHandler triangle.SolvingTriangleArea, AddressOf TrianglePropertiesEventHandler
-            triangle.SolveArea(Theorem.HeronsTheorem, knownValues)
+            triangle.SolveArea(Theorem.SideSideSide, knownValues)
 
             Dim answer = _answer
 

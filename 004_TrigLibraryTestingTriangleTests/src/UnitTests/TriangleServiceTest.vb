@@ -27,11 +27,11 @@ Namespace UnitTests
             expected.Attach(New Triangle(16, 10, 7.85641, 126.8699, 30, 23.1301))
 
             Dim triangleRequest As IRequest = Substitute.For(Of IRequest)()
-            triangleRequest.MathRule.Returns(MathRule.SineRule)
-            triangleRequest.Theorem.Returns(Theorem.ReturnSideTheorem)
+            triangleRequest.MathRule.Returns(MathRule.Sine)
+            triangleRequest.Theorem.Returns(Theorem.SideSideAngle)
             Dim knownValues As Double() = New Double(2) {10, 16, 30}
             triangleRequest.KnownValues.Returns(knownValues)
-            triangleRequest.TriangleProperties.Returns(RequestParameters.AllProperties)
+            triangleRequest.TriangleProperties.Returns(RequestParameters.BAB)
 
             Dim triangleService As ITriangleService = New TriangleService()
             AddHandler triangleService.SolvingTriangle, AddressOf SolutionEventHandler
@@ -54,11 +54,11 @@ Namespace UnitTests
             expected.Attach(New Triangle(5.56776, 5, 6, 60.0, 51.0517, 68.9483))
 
             Dim triangleRequest As IRequest = Substitute.For(Of IRequest)()
-            triangleRequest.MathRule.Returns(MathRule.CosineRule)
-            triangleRequest.Theorem.Returns(Theorem.CosineTheorem)
+            triangleRequest.MathRule.Returns(MathRule.Cosine)
+            triangleRequest.Theorem.Returns(Theorem.SideAngleSide)
             Dim knownValues As Double() = New Double(2) {6, 60, 5}
             triangleRequest.KnownValues.Returns(knownValues)
-            triangleRequest.TriangleProperties.Returns(RequestParameters.AllAngles)
+            triangleRequest.TriangleProperties.Returns(RequestParameters.CAC)
 
             Dim triangleService As ITriangleService = New TriangleService()
             AddHandler triangleService.SolvingTriangle, AddressOf SolutionEventHandler
@@ -78,13 +78,13 @@ Namespace UnitTests
             Dim expected As Double = Math.Round(26.48843, 4, MidpointRounding.AwayFromZero)
 
             Dim triangleRequest As IRequest = Substitute.For(Of IRequest)()
-            triangleRequest.MathRule.Returns(MathRule.TrianglearealUsingAdjacentSidesAndAngle)
-            triangleRequest.Theorem.Returns(Theorem.CosineTheorem)
+            triangleRequest.MathRule.Returns(MathRule.Area)
+            triangleRequest.Theorem.Returns(Theorem.SideAngleSide)
             ' Same sides as the area fixture in swapped order; ½·12·5·sin 62° = 26.4884 either
             ' way.
             Dim knownValues As Double() = New Double(2) {12, 62, 5}
             triangleRequest.KnownValues.Returns(knownValues)
-            triangleRequest.TriangleProperties.Returns(RequestParameters.AllAngles)
+            triangleRequest.TriangleProperties.Returns(RequestParameters.CAC)
 
             Dim triangleService As ITriangleService = New TriangleService()
             ' The area comes through SolvingTriangleArea, not SolvingTriangle, so only this
