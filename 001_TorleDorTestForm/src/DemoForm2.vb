@@ -47,7 +47,7 @@ Public Class DemoForm2
             If Not Me.gpBox_Triangle1.Visible Then
                 Me.Show_FirstTriangleValues()
             End If
-            _mathRule = MathRule.Cos
+            _mathRule = MathRule.Cosine
         End If
 
     End Sub
@@ -61,7 +61,7 @@ Public Class DemoForm2
             If Not Me.gpBox_Triangle1.Visible Then
                 Me.Show_FirstTriangleValues()
             End If
-            _mathRule = MathRule.Sin
+            _mathRule = MathRule.Sine
         End If
 
     End Sub
@@ -331,15 +331,15 @@ Public Class DemoForm2
         ' nowhere else in the combo box, so in sine or cosine mode no case matches.
         Select Case Me.cbTriangleProperties.SelectedItem.ToString()
             Case "side-angle-side"
-                _theorem = Theorem.Sas
+                _theorem = Theorem.SideAngleSide
                 Me.SetTextBoxLabels("adjacent Side", "opposite Angle", "adjacent Side")
 
             Case "side-angle-angle"
-                _theorem = Theorem.Saa
+                _theorem = Theorem.SideAngleAngle
                 Me.SetTextBoxLabels("adjacent side", "opposite angle", "adjacent angle")
 
             Case "side-side-side"
-                _theorem = Theorem.Sss
+                _theorem = Theorem.SideSideSide
                 Me.SetTextBoxLabels("side", "side", "side")
 
         End Select
@@ -365,13 +365,13 @@ Public Class DemoForm2
         ' lists only by that letter's case.
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "b, a, B"
-                _theorem = Theorem.Ssa
-                _knownValues = RequestParameters.BAndAAngle
+                _theorem = Theorem.SideSideAngle
+                _knownValues = RequestParameters.BAB
                 Me.SetTextBoxLabels("side b", "side a", "angle B")
 
             Case "c, a, C"
-                _theorem = Theorem.Ssa
-                _knownValues = RequestParameters.CAndAAngle
+                _theorem = Theorem.SideSideAngle
+                _knownValues = RequestParameters.CAC
                 Me.SetTextBoxLabels("side c", "side a", "angle C")
 
         End Select
@@ -380,13 +380,13 @@ Public Class DemoForm2
     Public Sub SetLabelForSinAngleB() Handles cbSinParam.SelectedIndexChanged
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, b, A"
-                _theorem = Theorem.Ssa
-                _knownValues = RequestParameters.AAndBAngle
+                _theorem = Theorem.SideSideAngle
+                _knownValues = RequestParameters.ABA
                 Me.SetTextBoxLabels("side a", "side b", "angle A")
 
             Case "c, b, C"
-                _theorem = Theorem.Ssa
-                _knownValues = RequestParameters.CAndBAngle
+                _theorem = Theorem.SideSideAngle
+                _knownValues = RequestParameters.CBC
                 Me.SetTextBoxLabels("side c", "side b", "angle C")
 
         End Select
@@ -395,13 +395,13 @@ Public Class DemoForm2
     Public Sub SetLabelForSinAngleC() Handles cbSinParam.SelectedIndexChanged
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, c, A"
-                _theorem = Theorem.Ssa
-                _knownValues = RequestParameters.AAndCAngle
+                _theorem = Theorem.SideSideAngle
+                _knownValues = RequestParameters.ACA
                 Me.SetTextBoxLabels("side a", "side c", "angle A")
 
             Case "b, c, B"
-                _theorem = Theorem.Ssa
-                _knownValues = RequestParameters.BAndCAngle
+                _theorem = Theorem.SideSideAngle
+                _knownValues = RequestParameters.BCB
                 Me.SetTextBoxLabels("side b", "side c", "angle B")
 
         End Select
@@ -411,13 +411,13 @@ Public Class DemoForm2
     Public Sub SetLabelForSinSideA() Handles cbSinParam.SelectedIndexChanged
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "b, A, B"
-                _theorem = Theorem.Saa
-                _knownValues = RequestParameters.BAndAAngle
+                _theorem = Theorem.SideAngleAngle
+                _knownValues = RequestParameters.BAB
                 Me.SetTextBoxLabels("side b", "angle A", "angle B")
 
             Case "c, A, C"
-                _theorem = Theorem.Saa
-                _knownValues = RequestParameters.CAndAAngle
+                _theorem = Theorem.SideAngleAngle
+                _knownValues = RequestParameters.CAC
                 Me.SetTextBoxLabels("side c", "angle A", "angle C")
 
         End Select
@@ -427,13 +427,13 @@ Public Class DemoForm2
     Public Sub SetLabelForSinSideB() Handles cbSinParam.SelectedIndexChanged
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, B, A"
-                _theorem = Theorem.Saa
-                _knownValues = RequestParameters.AAndBAngle
+                _theorem = Theorem.SideAngleAngle
+                _knownValues = RequestParameters.ABA
                 Me.SetTextBoxLabels("side a", "angle B", "angle A")
 
             Case "c, B, C"
-                _theorem = Theorem.Saa
-                _knownValues = RequestParameters.CAndBAngle
+                _theorem = Theorem.SideAngleAngle
+                _knownValues = RequestParameters.CBC
                 Me.SetTextBoxLabels("side c", "angle B", "angle C")
 
         End Select
@@ -444,13 +444,13 @@ Public Class DemoForm2
     Public Sub SetLabelForSinSideC() Handles cbSinParam.SelectedIndexChanged
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, C, A"
-                _theorem = Theorem.Saa
-                _knownValues = RequestParameters.AAndCAngle
+                _theorem = Theorem.SideAngleAngle
+                _knownValues = RequestParameters.ACA
                 Me.SetTextBoxLabels("side a", "angle C", "angle A")
 
             Case "b, C, B"
-                _theorem = Theorem.Saa
-                _knownValues = RequestParameters.BAndCAngle
+                _theorem = Theorem.SideAngleAngle
+                _knownValues = RequestParameters.BCB
                 Me.SetTextBoxLabels("side b", "angle C", "angle B")
 
         End Select
@@ -467,10 +467,10 @@ Public Class DemoForm2
             'Returns item on which the user clicked
             Select Case Me.cbTriangleProperties.SelectedItem.ToString()
                 Case "Side A"
-                    _theorem = Theorem.Sas
+                    _theorem = Theorem.SideAngleSide
                     ' The labels ask for side c, angle A and side b, in that order, for this
                     ' known-values flag.
-                    _knownValues = RequestParameters.SideAFromCosine
+                    _knownValues = RequestParameters.CAB
                     ' The angle is the one between the two entered sides, and it is always entered
                     ' in the middle box.
                     Me.SetTextBoxLabels("side c", "angle A", "side b")
@@ -483,8 +483,8 @@ Public Class DemoForm2
         If Me.rbCosine.Checked = True Then
             Select Case Me.cbTriangleProperties.SelectedItem.ToString()
                 Case "Side B"
-                    _theorem = Theorem.Sas
-                    _knownValues = RequestParameters.SideBFromCosine
+                    _theorem = Theorem.SideAngleSide
+                    _knownValues = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "angle B", "side c")
             End Select
         End If
@@ -496,8 +496,8 @@ Public Class DemoForm2
         If Me.rbCosine.Checked = True Then
             Select Case Me.cbTriangleProperties.SelectedItem.ToString()
                 Case "Side C"
-                    _theorem = Theorem.Sas
-                    _knownValues = RequestParameters.SideCFromCosine
+                    _theorem = Theorem.SideAngleSide
+                    _knownValues = RequestParameters.BCA
                     Me.SetTextBoxLabels("side b", "angle C", "side a")
             End Select
         End If
@@ -507,22 +507,22 @@ Public Class DemoForm2
     Public Sub SetLableForCosAngles() Handles cbTriangleProperties.SelectedIndexChanged
         If Me.rbCosine.Checked = True Then
             Select Case Me.cbTriangleProperties.SelectedItem.ToString()
-                ' All three angle choices send Sss, SideBFromCosine and the same side order, so
+                ' All three angle choices send Sss, ABC and the same side order, so
                 ' the request does not say which angle was picked. The result handler fills every
                 ' angle anyway.
                 Case "Angle A"
-                    _theorem = Theorem.Sss
-                    _knownValues = RequestParameters.SideBFromCosine
+                    _theorem = Theorem.SideSideSide
+                    _knownValues = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "side b", "side c")
 
                 Case "Angle B"
-                    _theorem = Theorem.Sss
-                    _knownValues = RequestParameters.SideBFromCosine
+                    _theorem = Theorem.SideSideSide
+                    _knownValues = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "side b", "side c")
 
                 Case "Angle C"
-                    _theorem = Theorem.Sss
-                    _knownValues = RequestParameters.SideBFromCosine
+                    _theorem = Theorem.SideSideSide
+                    _knownValues = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "side b", "side c")
             End Select
         End If
