@@ -442,7 +442,7 @@ Partial Class Main
         Me.AnswerBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.AnswerBox.Cursor = System.Windows.Forms.Cursors.No
         resources.ApplyResources(Me.AnswerBox, "AnswerBox")
-        Me.AnswerBox.ForeColor = System.Drawing.Color.Transparent
+        Me.AnswerBox.ForeColor = System.Drawing.Color.White
         Me.AnswerBox.Name = "AnswerBox"
         Me.AnswerBox.ReadOnly = True
         '
@@ -478,7 +478,7 @@ Partial Class Main
         'Fixer
         '
         Me.Fixer.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.Fixer.ForeColor = System.Drawing.Color.Transparent
+        Me.Fixer.ForeColor = System.Drawing.Color.White
         resources.ApplyResources(Me.Fixer, "Fixer")
         Me.Fixer.Maximum = New Decimal(New Integer() {9, 0, 0, 0})
         Me.Fixer.Name = "Fixer"

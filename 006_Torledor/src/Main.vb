@@ -14,7 +14,7 @@ Partial Public Class Main
     Dim DivClick As Boolean = False
     Dim MultClick As Boolean = False
     Private Sub AreaRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AreaRadio.CheckedChanged
-        PictureBox1.Load("Torledor_Previews\AreaRule.png")
+        PictureBox1.Load("Torledor_Previews/AreaRule.png")
         Form3.Visible = False
         NumericUpDown2.Visible = False
         Label6.Text = "Area:"
@@ -80,7 +80,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub SineRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SineRadio.CheckedChanged
-        PictureBox1.Load("Torledor_Previews\SineRule.png")
+        PictureBox1.Load("Torledor_Previews/SineRule.png")
         ComboBox1.Items.Remove("Area")
         Label6.Text = "Sin<A>"
         Label4.Text = "Sin<B>"
@@ -132,7 +132,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub CosineRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CosineRadio.CheckedChanged
-        PictureBox1.Load("Torledor_Previews\CosineRule.png")
+        PictureBox1.Load("Torledor_Previews/CosineRule.png")
         Form3.Visible = False
         NumericUpDown2.Visible = False
         ComboBox1.Items.Remove("AngleY")
@@ -556,7 +556,7 @@ RepeatTheSplash:
         If DIV >= 1 Then
             AnswerBox.Text = "Invalid number."
         Else
-            AnswerBox.Text = Math.Round((ToDegrees(Math.Asin(DIV))), Form3.DecimalsUpDown.Value) & " degrees"
+            AnswerBox.Text = Math.Round((ToDegrees(Math.Asin(DIV))), CInt(Form3.DecimalsUpDown.Value)) & " degrees"
         End If
     End Sub
     ''' <summary>
@@ -577,7 +577,7 @@ RepeatTheSplash:
 
         Dim PossibleTypingError As Decimal
         PossibleTypingError = Math.Sin(ToRadians(NumericUpDown2.Value)) * SIDENULL
-        Dim Producer As Decimal = Math.Round(PossibleTypingError / Math.Sin(ToRadians(NumericUpDown1.Value)), Form3.DecimalsUpDown.Value)
+        Dim Producer As Decimal = Math.Round(PossibleTypingError / Math.Sin(ToRadians(NumericUpDown1.Value)), CInt(Form3.DecimalsUpDown.Value))
         Ans = Producer
         If Ans < 0 Then
             Ans = Ans / -1
@@ -604,7 +604,7 @@ RepeatTheSplash:
         PossibleTypingError = Math.Sin(ToRadians(NumericUpDown1.Value)) * SIDEY
         ' NumericUpDown2 can be 0, and sin 0 makes this quotient infinite. Storing that in the
         ' Decimal Ans throws OverflowException.
-        Ans = Math.Round(PossibleTypingError / Math.Sin(ToRadians(NumericUpDown2.Value)), Form3.DecimalsUpDown.Value)
+        Ans = Math.Round(PossibleTypingError / Math.Sin(ToRadians(NumericUpDown2.Value)), CInt(Form3.DecimalsUpDown.Value))
         If Ans < 0 Then
             Ans = Ans / -1
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals in Configuration window then, Click Save Settings; Click Calculate again."

@@ -1,0 +1,3 @@
+Public Class CONFIGCOS
+
+End Class

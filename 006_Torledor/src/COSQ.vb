@@ -1,0 +1,3 @@
+Public Class COSQ
+
+End Class

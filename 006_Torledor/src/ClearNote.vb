@@ -1,0 +1,3 @@
+Public Class ClearNote
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Previews
+
+End Class

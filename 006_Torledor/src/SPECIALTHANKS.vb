@@ -1,0 +1,3 @@
+Public Class SPECIALTHANKS
+
+End Class

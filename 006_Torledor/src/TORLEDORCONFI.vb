@@ -1,0 +1,3 @@
+Public Class TORLEDORCONFI
+
+End Class

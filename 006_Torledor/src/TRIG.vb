@@ -1,0 +1,3 @@
+Public Class TRIG
+
+End Class
