@@ -84,6 +84,7 @@ Partial Public Class Main
         ComboBox1.Items.Remove("Area")
         Label6.Text = "Sin<A>"
         Label4.Text = "Sin<B>"
+        NumericUpDown2.Visible = SineRadio.Checked
         If SideXBox.TextLength > 0 Or SideYBox.TextLength > 0 Or Convert.ToDouble(NumericUpDown1.Value) > 20 And IO.File.Exists("c:\Program Files\Torledor\Trigbase\Subjects.bat") = False Then
             ClearNote.Show()
             SideYBox.Clear()
@@ -478,7 +479,7 @@ RepeatTheSplash:
         STORE = SideyPower + SidezPower
         DIVIDEND = SidexPower - STORE
 
-        ' A negative dividend is negated to give y^2 + z^2 - x^2. Example: x = 3, y = 4, z = 5
+        ' Both branches negate the dividend to give y^2 + z^2 - x^2. Example: x = 3, y = 4, z = 5
         ' gives 9 - 41 = -32, then 32 / 40 = 0.8, and Acos gives 36.87, shown as 37 degrees.
         If DIVIDEND < 0 Then
             DIVIDEND = DIVIDEND / -1
@@ -494,7 +495,7 @@ RepeatTheSplash:
         Dim DIVISOR2 As Decimal
         DIVISOR2 = 2 * (AreaDivision * Division)
         Dim DIV2 As Decimal
-        DIV2 = DIVIDEND / DIVISOR2
+        DIV2 = -DIVIDEND / DIVISOR2
         AnswerBox.Text = Math.Round((Math.Acos(DIV2) * 180) / Math.PI, 0) & " degrees"
     End Sub
 
@@ -1096,21 +1097,45 @@ RepeatTheSplash:
     End Sub
 
     Private Sub Equals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Equals.Click
-
+        Dim Second As Double = Double.Parse(Display.Text)
+        If PlusClick Then
+            Display.Text = Numerator + Second
+        ElseIf MinusClick Then
+            Display.Text = Numerator - Second
+        ElseIf MultClick Then
+            Display.Text = Numerator * Second
+        ElseIf DivClick Then
+            Display.Text = Numerator / Second
+        End If
+        PlusClick = False
+        MinusClick = False
+        MultClick = False
+        DivClick = False
     End Sub
 
 
     Private Sub Sin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sin.Click
-
-
+        If InverseTick.Checked Then
+            Display.Text = ToDegrees(Math.Asin(Double.Parse(Display.Text)))
+        Else
+            Display.Text = Math.Sin(ToRadians(Double.Parse(Display.Text)))
+        End If
     End Sub
 
     Private Sub Cos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cos.Click
-
+        If InverseTick.Checked Then
+            Display.Text = ToDegrees(Math.Acos(Double.Parse(Display.Text)))
+        Else
+            Display.Text = Math.Cos(ToRadians(Double.Parse(Display.Text)))
+        End If
     End Sub
 
     Private Sub Tan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tan.Click
-
+        If InverseTick.Checked Then
+            Display.Text = ToDegrees(Math.Atan(Double.Parse(Display.Text)))
+        Else
+            Display.Text = Math.Tan(ToRadians(Double.Parse(Display.Text)))
+        End If
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -1123,7 +1148,24 @@ RepeatTheSplash:
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinus.Click
+        Numerator = Double.Parse(Display.Text)
+        CStore.Text = Numerator & btnMinus.Text
+        MinusClick = True
+        Display.Clear()
+    End Sub
 
+    Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus.Click
+        Numerator = Double.Parse(Display.Text)
+        CStore.Text = Numerator & btnPlus.Text
+        PlusClick = True
+        Display.Clear()
+    End Sub
+
+    Private Sub btnDiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDiv.Click
+        Numerator = Double.Parse(Display.Text)
+        CStore.Text = Numerator & btnDiv.Text
+        DivClick = True
+        Display.Clear()
     End Sub
 
     Private Sub btnMult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMult.Click
@@ -1132,6 +1174,8 @@ RepeatTheSplash:
         ' caption.
         Numerator = Double.Parse(Display.Text)
         CStore.Text = Numerator & btnMult.Text
+        MultClick = True
+        Display.Clear()
     End Sub
 
 
