@@ -509,7 +509,7 @@ namespace TrigMath.Trigonometry
             if (!IsTriangle(sinC))
                 throw new System.Exception("No triangle exists for these measurements.");
 
-            double angleC1 = SineTheorem.CalcDegrees_C(sideC, sideA, degreesA);
+            double angleC1 = ConversionHelper.RadianToDegrees(System.Math.Asin(sinC));
             double angleB1 = CalcMissingDegree(degreesA, angleC1);
             double sideB1 = SineTheorem.CalcLngthSide_B(sideA, angleB1, degreesA);
             Triangle solvedTriangle1 = new Triangle(sideA, sideB1, sideC, degreesA, angleB1, angleC1);
