@@ -1148,33 +1148,34 @@ RepeatTheSplash:
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinus.Click
-        Numerator = Double.Parse(Display.Text)
-        CStore.Text = Numerator & btnMinus.Text
+        StoreNumerator(btnMinus)
         MinusClick = True
-        Display.Clear()
     End Sub
 
     Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus.Click
-        Numerator = Double.Parse(Display.Text)
-        CStore.Text = Numerator & btnPlus.Text
+        StoreNumerator(btnPlus)
         PlusClick = True
-        Display.Clear()
     End Sub
 
     Private Sub btnDiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDiv.Click
-        Numerator = Double.Parse(Display.Text)
-        CStore.Text = Numerator & btnDiv.Text
+        StoreNumerator(btnDiv)
         DivClick = True
-        Display.Clear()
     End Sub
 
     Private Sub btnMult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMult.Click
+        StoreNumerator(btnMult)
+        MultClick = True
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the first number of an operator key and clears Display for the second.
+    ''' </summary>
+    Private Sub StoreNumerator(ByVal key As Button)
         ' Double.Parse throws FormatException on an empty or non-numeric display. Numerator is
         ' untyped, so it holds the boxed Double, and CStore shows it followed by the button
         ' caption.
         Numerator = Double.Parse(Display.Text)
-        CStore.Text = Numerator & btnMult.Text
-        MultClick = True
+        CStore.Text = Numerator & key.Text
         Display.Clear()
     End Sub
 
