@@ -1115,26 +1115,26 @@ RepeatTheSplash:
 
 
     Private Sub Sin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sin.Click
-        If InverseTick.Checked Then
-            Display.Text = ToDegrees(Math.Asin(Double.Parse(Display.Text)))
-        Else
-            Display.Text = Math.Sin(ToRadians(Double.Parse(Display.Text)))
-        End If
+        ApplyTrig(AddressOf Math.Sin, AddressOf Math.Asin)
     End Sub
 
     Private Sub Cos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cos.Click
-        If InverseTick.Checked Then
-            Display.Text = ToDegrees(Math.Acos(Double.Parse(Display.Text)))
-        Else
-            Display.Text = Math.Cos(ToRadians(Double.Parse(Display.Text)))
-        End If
+        ApplyTrig(AddressOf Math.Cos, AddressOf Math.Acos)
     End Sub
 
     Private Sub Tan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tan.Click
+        ApplyTrig(AddressOf Math.Tan, AddressOf Math.Atan)
+    End Sub
+
+    ''' <summary>
+    ''' Replaces Display's angle in degrees by its function, or with Inverse ticked Display's
+    ''' value by the inverse function's angle in degrees.
+    ''' </summary>
+    Private Sub ApplyTrig(ByVal direct As Func(Of Double, Double), ByVal inverse As Func(Of Double, Double))
         If InverseTick.Checked Then
-            Display.Text = ToDegrees(Math.Atan(Double.Parse(Display.Text)))
+            Display.Text = ToDegrees(inverse(Double.Parse(Display.Text)))
         Else
-            Display.Text = Math.Tan(ToRadians(Double.Parse(Display.Text)))
+            Display.Text = direct(ToRadians(Double.Parse(Display.Text)))
         End If
     End Sub
 
