@@ -601,8 +601,8 @@ Public Class DemoForm2
 
     ''' <summary>
     ''' Clears old answers, parses the three boxes in X, Y, Z order and sends one request. An empty
-    ''' or non-numeric box makes Double.Parse throw before any request is built. Parsing uses the
-    ''' current culture's decimal separator.
+    ''' or non-numeric box, or values with no triangle, are reported in a message box. Parsing uses
+    ''' the current culture's decimal separator.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCalculate.Click
         'clean up display
@@ -615,16 +615,20 @@ Public Class DemoForm2
 
         'declare input parameters array
         Dim parameters(2) As Double
-        'parse input values into array
-        parameters(0) = Double.Parse(Me.txtBox_X.Text)
-        parameters(1) = Double.Parse(Me.txtBox_Y.Text)
-        parameters(2) = Double.Parse(Me.txtBox_Z.Text)
+        Try
+            'parse input values into array
+            parameters(0) = Double.Parse(Me.txtBox_X.Text)
+            parameters(1) = Double.Parse(Me.txtBox_Y.Text)
+            parameters(2) = Double.Parse(Me.txtBox_Z.Text)
 
-        'new request
-        Dim myRequest As New Request(_mathRule, _theorem, _knownValues, parameters)
+            'new request
+            Dim myRequest As New Request(_mathRule, _theorem, _knownValues, parameters)
 
-        'pass request to solveTriangle 
-        _triangleService.SolveTriangle(myRequest)
+            'pass request to solveTriangle 
+            _triangleService.SolveTriangle(myRequest)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message.ToString())
+        End Try
     End Sub
 #End Region
 

@@ -72,13 +72,19 @@ Public Class DemoForm2Test
     End Sub
 
     <Test()>
-    Public Sub Sine_rule_reports_values_with_no_triangle()
+    Public Sub Sine_rule_reports_an_empty_box_and_values_with_no_triangle()
         _form.rbSine.Checked = True
         _form.cbTriangleProperties.SelectedItem = "Angle A"
         _form.cbSinParam.SelectedItem = "b, a, B"
 
-        Dim ex = Assert.Throws(Of Exception)(Sub() Calculate("15", "20", "57"))
-        Assert.AreEqual("There is no triangle for these values.", ex.Message)
+        Using box As New DialogAnswer(DialogResult.OK)
+            Calculate("15", "", "57")
+            Assert.AreEqual("Input string was not in a correct format.", box.Message)
+        End Using
+        Using box As New DialogAnswer(DialogResult.OK)
+            Calculate("15", "20", "57")
+            Assert.AreEqual("There is no triangle for these values.", box.Message)
+        End Using
     End Sub
 
     <Test()>
