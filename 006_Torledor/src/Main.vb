@@ -769,10 +769,10 @@ RepeatTheSplash:
         If Whole < 0 Then
             Whole = Whole / -1
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals then, Click Calculate again."
-            AnswerBox.Text = Whole & " mm^3"
+            AnswerBox.Text = Whole & " cm^2"
         Else
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals then, Click Calculate again."
-            AnswerBox.Text = Whole & " mm^3"
+            AnswerBox.Text = Whole & " cm^2"
         End If
     End Sub
     'Event Resets.
@@ -865,7 +865,7 @@ RepeatTheSplash:
 
         ElseIf CosineRadio.Checked = True And ComboBox1.SelectedItem = "SideY" Then
             ErrorProvider1.Clear()
-            If IO.File.Exists("C:/Program Files/Torledor") = True Then
+            If IO.File.Exists("C:/Program Files/Torledor/Trigbase/Torledor.bat") = True Then
                 CONFIGCOS.Show()
             Else
                 COSQ.Show()
@@ -873,7 +873,7 @@ RepeatTheSplash:
 
         ElseIf CosineRadio.Checked = True And ComboBox1.SelectedItem = "SideZ" Then
             ErrorProvider1.Clear()
-            If IO.File.Exists("C:/Program Files/Torledor") = True Then
+            If IO.File.Exists("C:/Program Files/Torledor/Trigbase/Torledor.bat") = True Then
                 CONFIGCOS.Show()
             Else
                 COSQ.Show()
@@ -881,7 +881,7 @@ RepeatTheSplash:
 
         ElseIf CosineRadio.Checked = True And ComboBox1.SelectedItem = "AngleX" Then
             ErrorProvider1.Clear()
-            If IO.File.Exists("C:/Program Files/Torledor") = True Then
+            If IO.File.Exists("C:/Program Files/Torledor/Trigbase/Torledor.bat") = True Then
                 CONFIGCOS.Show()
             Else
                 COSQ.Show()

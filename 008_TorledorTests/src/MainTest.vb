@@ -47,7 +47,7 @@ Public Class MainTest
 
     <Test()>
     Public Sub Area_rule_solves_each_subject()
-        Assert.AreEqual("10 mm^3", Calculate("Area", "4", "5", "", 30))
+        Assert.AreEqual("10 cm^2", Calculate("Area", "4", "5", "", 30))
         Assert.AreEqual("4 cm", Calculate("SideX", "", "5", "10", 30))
         Assert.AreEqual("5 cm", Calculate("SideY", "4", "", "10", 30))
         Assert.AreEqual("30 degrees", Calculate("AngleX", "4", "5", "10", 0))
