@@ -105,7 +105,7 @@ Public Class SineRule
             ' d=12, c=30 gives height 6.
             Dim height = .CalculateTriangleHeight(oppositeSide, adjacentAngle)
 
-            ' IsAcuteAngle counts exactly 90 as acute, so a right given angle takes this path.
+            ' A right given angle is not acute, so it takes the second block below.
             If .IsAcuteAngle(adjacentAngle) Then
                 If adjacentSide < height Then
                     Throw New Exception("No possible triangle exists")
@@ -153,10 +153,10 @@ Public Class SineRule
                 End If
             End If
 
-            ' This is a separate check, not an Else. It runs for given angles over 90, after the
-            ' acute block.
+            ' This is a separate check, not an Else. It runs for given angles of 90 or more, after
+            ' the acute block.
             If .IsAcuteAngle(adjacentAngle) = False Then
-                ' With an obtuse given angle, adjacentSide must be strictly longer than
+                ' With a right or obtuse given angle, adjacentSide must be strictly longer than
                 ' oppositeSide; equal or shorter throws.
                 If adjacentSide <= oppositeSide Then
                     Throw New Exception("No possible triangle exists")
@@ -256,8 +256,8 @@ Public Class SineRule
     ''' <returns>A Boolean identifying if its a acute angle.</returns>
     ''' <remarks>Assumes an angle in degrees.</remarks>
     Private Function IsAcuteAngle(ByVal adjacentAngle As Double) As Boolean
-        ' The bound is inclusive, so 90 counts as acute.
-        If adjacentAngle <= 90 Then
+        ' The bound is exclusive, so 90 does not count as acute.
+        If adjacentAngle < 90 Then
             Return True
         Else
             Return False
