@@ -38,11 +38,12 @@ Public Class CosineRuleTest
         Assert.That(_eventSolution.Items.Count, [Is].EqualTo(1))
     End Sub
 
+    <Test()>
     Public Sub Fire_solving_solution_event_for_side_side_side()
         'Arrange
         Dim expectedSolution As New Solution()
         expectedSolution.Attach(New Triangle(4, 5, 6, 41.4096, 55.7711, 82.8193))
-        Dim angles() As Double = {6, 60, 5}
+        Dim angles() As Double = {4, 5, 6}
         'Act
         AddHandler _cosineSolutionHelper.SolvingShape, AddressOf SolutionEventHandler
         _cosineSolutionHelper.SolveShape(Theorem.SideSideSide, RequestParameters.ABC, angles)

@@ -9,9 +9,9 @@ Public Class SolutionsTest
     Private _solutions As ISolution(Of ITriangle)
 
     ''' <summary>
-    ''' This runs once, so _solutions is shared by the tests below.
+    ''' This runs before each test, so every test starts from an empty _solutions.
     ''' </summary>
-    <TestFixtureSetUp()>
+    <SetUp()>
     Public Sub Intitialize()
         _solutions = New Solution
     End Sub
@@ -42,8 +42,8 @@ Public Class SolutionsTest
     <Test()>
     Public Sub Clear_Solutions_List()
 
-        ' This depends on Add_Two_Triangles_To_A_Solutions_List having run earlier on the shared
-        ' list.
+        _solutions.Attach(Substitute.For(Of ITriangle)())
+        _solutions.Attach(Substitute.For(Of ITriangle)())
         Assert.That(_solutions.Items.Count(), [Is].EqualTo(2))
 
         _solutions.Clear()
