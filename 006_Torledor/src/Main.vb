@@ -261,75 +261,79 @@ RepeatTheSplash:
 
         ' Each branch tests the subject and the rule together, and the first match wins. A subject
         ' not offered for the checked rule matches nothing, and the click does nothing.
-        If ComboBox1.SelectedItem = Nothing Then
-            MessageBox.Show("Please select subject formular in the Solving menu.", "Notification", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-        ElseIf ComboBox1.SelectedItem.Equals("SideX") = True And AreaRadio.Checked = True Then
-            SideX_Area()
-        ElseIf ComboBox1.SelectedItem = "SideY" And AreaRadio.Checked = True Then
-            SideY_Area()
-        ElseIf ComboBox1.SelectedItem = "AngleX" And AreaRadio.Checked = True Then
-            Label9.Text = " "
-            ' The angle routines round by their own fixed rule, not by Fixer, so this only flags
-            ' the control and the calculation still runs.
-            If Fixer.Value > 0 Then
-                ErrorProvider1.SetError(Fixer, "An angle does not have decimals.")
+        Try
+            If ComboBox1.SelectedItem = Nothing Then
+                MessageBox.Show("Please select subject formular in the Solving menu.", "Notification", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            ElseIf ComboBox1.SelectedItem.Equals("SideX") = True And AreaRadio.Checked = True Then
+                SideX_Area()
+            ElseIf ComboBox1.SelectedItem = "SideY" And AreaRadio.Checked = True Then
+                SideY_Area()
+            ElseIf ComboBox1.SelectedItem = "AngleX" And AreaRadio.Checked = True Then
+                Label9.Text = " "
+                ' The angle routines round by their own fixed rule, not by Fixer, so this only flags
+                ' the control and the calculation still runs.
+                If Fixer.Value > 0 Then
+                    ErrorProvider1.SetError(Fixer, "An angle does not have decimals.")
 
-            Else
-                ErrorProvider1.Clear()
+                Else
+                    ErrorProvider1.Clear()
+                End If
+
+                Angle_Area()
+
+            ElseIf ComboBox1.SelectedItem = "Area" And AreaRadio.Checked = True Then
+                Area_Area()
+            ElseIf ComboBox1.SelectedItem = "SideX" And SineRadio.Checked = True Then
+                SideX_Sine()
+
+            ElseIf SineRadio.Checked = True And ComboBox1.SelectedItem = "SideY" Then
+                SideY_Sine()
+            ElseIf ComboBox1.SelectedItem = "AngleX" And SineRadio.Checked = True Then
+                Label9.Text = " "
+
+                If Fixer.Value > 0 Then
+                    ErrorProvider1.SetError(Fixer, "An angle does not have decimals.")
+                Else
+                    ErrorProvider1.Clear()
+                End If
+
+                AngleX_Sine()
+
+            ElseIf ComboBox1.SelectedItem = "AngleY" And SineRadio.Checked = True Then
+                Label9.Text = " "
+                If Fixer.Value > 0 Then
+                    ErrorProvider1.SetError(Fixer, "An angle does not have decimals.")
+
+                Else
+                    ErrorProvider1.Clear()
+                End If
+
+                AngleY_Sine()
+                'Cosine rule
+            ElseIf ComboBox1.SelectedItem = "SideX" And CosineRadio.Checked = True Then
+                SideX_Cosine()
+
+            ElseIf ComboBox1.SelectedItem = "SideY" And CosineRadio.Checked = True Then
+                SideY_Cosine()
+
+            ElseIf ComboBox1.SelectedItem = "SideZ" And CosineRadio.Checked = True Then
+                SideZ_Cosine()
+
+
+            ElseIf ComboBox1.SelectedItem = "AngleX" And CosineRadio.Checked = True Then
+                Label9.Text = " "
+                If Fixer.Value > 0 Then
+                    ErrorProvider1.SetError(Fixer, "Angles do not have decimals.")
+                Else
+                    ErrorProvider1.Clear()
+                End If
+                Angle_Cosine()
+
+
             End If
-
-            Angle_Area()
-
-        ElseIf ComboBox1.SelectedItem = "Area" And AreaRadio.Checked = True Then
-            Area_Area()
-        ElseIf ComboBox1.SelectedItem = "SideX" And SineRadio.Checked = True Then
-            SideX_Sine()
-
-        ElseIf SineRadio.Checked = True And ComboBox1.SelectedItem = "SideY" Then
-            SideY_Sine()
-        ElseIf ComboBox1.SelectedItem = "AngleX" And SineRadio.Checked = True Then
-            Label9.Text = " "
-
-            If Fixer.Value > 0 Then
-                ErrorProvider1.SetError(Fixer, "An angle does not have decimals.")
-            Else
-                ErrorProvider1.Clear()
-            End If
-
-            AngleX_Sine()
-
-        ElseIf ComboBox1.SelectedItem = "AngleY" And SineRadio.Checked = True Then
-            Label9.Text = " "
-            If Fixer.Value > 0 Then
-                ErrorProvider1.SetError(Fixer, "An angle does not have decimals.")
-
-            Else
-                ErrorProvider1.Clear()
-            End If
-
-            AngleY_Sine()
-            'Cosine rule
-        ElseIf ComboBox1.SelectedItem = "SideX" And CosineRadio.Checked = True Then
-            SideX_Cosine()
-
-        ElseIf ComboBox1.SelectedItem = "SideY" And CosineRadio.Checked = True Then
-            SideY_Cosine()
-
-        ElseIf ComboBox1.SelectedItem = "SideZ" And CosineRadio.Checked = True Then
-            SideZ_Cosine()
-
-
-        ElseIf ComboBox1.SelectedItem = "AngleX" And CosineRadio.Checked = True Then
-            Label9.Text = " "
-            If Fixer.Value > 0 Then
-                ErrorProvider1.SetError(Fixer, "Angles do not have decimals.")
-            Else
-                ErrorProvider1.Clear()
-            End If
-            Angle_Cosine()
-
-
-        End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Notification", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
 
     End Sub
 
@@ -1097,20 +1101,24 @@ RepeatTheSplash:
     End Sub
 
     Private Sub Equals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Equals.Click
-        Dim Second As Double = Double.Parse(Display.Text)
-        If PlusClick Then
-            Display.Text = Numerator + Second
-        ElseIf MinusClick Then
-            Display.Text = Numerator - Second
-        ElseIf MultClick Then
-            Display.Text = Numerator * Second
-        ElseIf DivClick Then
-            Display.Text = Numerator / Second
-        End If
-        PlusClick = False
-        MinusClick = False
-        MultClick = False
-        DivClick = False
+        Try
+            Dim Second As Double = Double.Parse(Display.Text)
+            If PlusClick Then
+                Display.Text = Numerator + Second
+            ElseIf MinusClick Then
+                Display.Text = Numerator - Second
+            ElseIf MultClick Then
+                Display.Text = Numerator * Second
+            ElseIf DivClick Then
+                Display.Text = Numerator / Second
+            End If
+            PlusClick = False
+            MinusClick = False
+            MultClick = False
+            DivClick = False
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Notification", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
 
@@ -1131,11 +1139,15 @@ RepeatTheSplash:
     ''' value by the inverse function's angle in degrees.
     ''' </summary>
     Private Sub ApplyTrig(ByVal direct As Func(Of Double, Double), ByVal inverse As Func(Of Double, Double))
-        If InverseTick.Checked Then
-            Display.Text = ToDegrees(inverse(Double.Parse(Display.Text)))
-        Else
-            Display.Text = direct(ToRadians(Double.Parse(Display.Text)))
-        End If
+        Try
+            If InverseTick.Checked Then
+                Display.Text = ToDegrees(inverse(Double.Parse(Display.Text)))
+            Else
+                Display.Text = direct(ToRadians(Double.Parse(Display.Text)))
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Notification", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -1171,12 +1183,16 @@ RepeatTheSplash:
     ''' Keeps the first number of an operator key and clears Display for the second.
     ''' </summary>
     Private Sub StoreNumerator(ByVal key As Button)
-        ' Double.Parse throws FormatException on an empty or non-numeric display. Numerator is
-        ' untyped, so it holds the boxed Double, and CStore shows it followed by the button
-        ' caption.
-        Numerator = Double.Parse(Display.Text)
-        CStore.Text = Numerator & key.Text
-        Display.Clear()
+        ' Double.Parse throws FormatException on an empty or non-numeric display, which is shown
+        ' in a message box. Numerator is untyped, so it holds the boxed Double, and CStore shows
+        ' it followed by the button caption.
+        Try
+            Numerator = Double.Parse(Display.Text)
+            CStore.Text = Numerator & key.Text
+            Display.Clear()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Notification", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
 

@@ -51,6 +51,11 @@ Public Class MainTest
         Assert.AreEqual("4 cm", Calculate("SideX", "", "5", "10", 30))
         Assert.AreEqual("5 cm", Calculate("SideY", "4", "", "10", 30))
         Assert.AreEqual("30 degrees", Calculate("AngleX", "4", "5", "10", 0))
+
+        Using box As New DialogAnswer(DialogResult.OK)
+            Calculate("Area", "", "", "", 30)
+            Assert.AreEqual("Conversion from string """" to type 'Integer' is not valid.", box.Message)
+        End Using
     End Sub
 
     <Test()>
@@ -115,6 +120,13 @@ Public Class MainTest
         _main.InverseTick.Checked = True
         Press(_main.One, _main.Tan)
         Assert.AreEqual("45", _main.Display.Text)
+
+        For Each key In {_main.btnMult, _main.Equals, _main.Sin}
+            Using box As New DialogAnswer(DialogResult.OK)
+                Press(key)
+                Assert.AreEqual("Input string was not in a correct format.", box.Message, key.Name)
+            End Using
+        Next
 
         _main.Button4.PerformClick()
         Assert.IsFalse(_main.Trigcalc.Visible)
