@@ -1,13 +1,11 @@
 Imports System.IO
 Partial Public Class Main
-    Dim chars As String = "<,>.';:|\}]{[+=)(&^%$#@!~`/"
     ''' <summary>
     ''' Holds the last result of the side routines and AngleX_Sine. The other angle routines and
     ''' Area_Area write AnswerBox directly.
     ''' </summary>
     Dim Ans As Decimal
     Dim Numerator = 0
-    Dim Answer As Integer = 0
 
     Dim MinusClick As Boolean = False
     Dim PlusClick As Boolean = False
@@ -347,9 +345,6 @@ RepeatTheSplash:
         Dim SideX As Integer
         Dim SideY As Integer 'Declares a variable to contain the numeric value of text box SideY.
         Dim Radians As Decimal
-        Dim SIDEXY As Integer
-        Dim SQRZX As Integer
-        Dim SQRZY As Integer
         'Initializes a variable to store the radians of the values.
         'Checks for letters to avoid runtime parse errors.
         If IsLetters(SideYBox.Text) Or IsLetters(AreaBox.Text) Then
@@ -362,8 +357,6 @@ RepeatTheSplash:
             SideX = AreaBox.Text 'The value of SideZ.
         End If
         sides = Math.Pow(SideY, 2) + Math.Pow(SideX, 2) 'This is the variable that holds the values for both sides' powers... 
-        SQRZX = Math.Pow(SideY, 2)
-        SQRZY = Math.Pow(SideX, 2)
         Dim Total As Integer = 2 * (SideY * SideX)
         Radians = ToRadians(NumericUpDown1.Value) 'Returns the radian of the given angle.
         ' Fixer is not applied here, so AnswerBox shows the full Decimal.
@@ -380,15 +373,11 @@ RepeatTheSplash:
         Dim SideY As Integer
 
         Dim StoreBothSides As Integer 'Variable to store values from both sidex and sidey boxes and later used as exempt their powers
-        Dim Powerx As Integer
 
-        Dim Powery As Integer
         Dim Radians As Decimal 'Initializes a variable to store the radians of the values.
-        Dim Answer As Decimal
-        Dim ToConvert As Char = "a"
         ' This first test looks only for "a"; the full a-to-z test below decides whether the
         ' calculation runs.
-        If SideXBox.Text.Contains(ToConvert) Then
+        If SideXBox.Text.Contains("a") Then
             Go.Enabled = False
             Status.Text = "Text found in SideX box. Use numeric values only."
         Else
@@ -402,8 +391,6 @@ RepeatTheSplash:
             SideX = SideXBox.Text 'The value of SideX.
             SideY = AreaBox.Text 'The value of SideZ.
             StoreBothSides = Math.Pow(SideX, 2) + Math.Pow(SideY, 2) 'Stores both the power values of side provided.
-            Powerx = Math.Pow(SideX, 2)
-            Powery = Math.Pow(SideY, 2)
             Dim Others As Integer = 2 * (SideX * SideY)
             Radians = ToRadians(NumericUpDown1.Value) 'Returns the radian of the given angle.
             Ans = Math.Sqrt(StoreBothSides - Others * Math.Cos(Radians))
@@ -421,10 +408,7 @@ RepeatTheSplash:
         Dim SideX As Integer
         Dim SideY As Integer
         Dim StoreBothSides As Integer 'Variable to store values from both sidex and sidey boxes and later used as exempt their powers
-        Dim Powerx As Integer
-        Dim Powery As Integer
         Dim Radians As Decimal 'Initializes a variable to store the radians of the values.
-        Dim Answer As Decimal
 
         'Checks for letters to avoid runtime parse errors.
         If IsLetters(SideXBox.Text) Or IsLetters(SideYBox.Text) Then
@@ -435,8 +419,6 @@ RepeatTheSplash:
         End If
 
         StoreBothSides = Math.Pow(SideY, 2) + Math.Pow(SideX, 2) 'Stores both the power values of side provided.
-        Powerx = Math.Pow(SideY, 2)
-        Powery = Math.Pow(SideX, 2)
         Dim Others As Integer = 2 * (SideY * SideX)
         Radians = ToRadians(NumericUpDown1.Value) 'Returns the radian of the given angle.
         Ans = Math.Sqrt(StoreBothSides - Others * Math.Cos(Radians))
@@ -453,12 +435,9 @@ RepeatTheSplash:
         Dim SideY As Integer = 0
         Dim Division As Decimal
         Dim AreaDivision As Decimal
-        Dim AreaX As Integer = 0
-        Dim AreaY As Integer = 0
         Dim AreaZ As Integer = 0
         Dim STORE As Decimal
         Dim DIVIDEND As Decimal
-        Dim Sidez As Integer
         Dim SidexPower As Integer
         Dim SideyPower As Integer
         Dim SidezPower As Integer
@@ -571,7 +550,6 @@ RepeatTheSplash:
     Sub SideX_Sine()
         Dim SIDENULL As Decimal
 
-        Dim Answer As Decimal
         If IsLetters(SideYBox.Text) Then
             ErrorProvider1.SetError(NumericUpDown1, "Invalid Input.")
         Else
@@ -624,7 +602,6 @@ RepeatTheSplash:
     ''' Inverts the relation in Area_Area, y = Area / (x * sin angle), rounded to Fixer digits.
     ''' </summary>
     Sub SideY_Area()
-        Dim SideY As Decimal
         Dim AreaBox As Decimal
         Dim SideX As Decimal
         If IsLetters(SideXBox.Text) Or IsLetters(Me.AreaBox.Text) Then
@@ -685,8 +662,6 @@ RepeatTheSplash:
 
         Dim Answer As Decimal
 
-        Dim DNS As Integer = 0
-
         If IsLetters(SideXBox.Text) Or IsLetters(SideYBox.Text) Or IsLetters(AreaBox.Text) Then
             ErrorProvider1.SetError(NumericUpDown1, "Invalid Input.")
         Else
@@ -713,7 +688,6 @@ RepeatTheSplash:
     ''' x = Area / (y * sin angle). In this area routine, letters skip the calculation entirely.
     ''' </summary>
     Sub SideX_Area()
-        Dim SideY As Decimal
         Dim OtherFuncs As Decimal
         Dim Sides As Integer
         If IsLetters(SideYBox.Text) Or IsLetters(AreaBox.Text) Then
@@ -752,18 +726,13 @@ RepeatTheSplash:
     Sub Area_Area()
         Dim Whole As Decimal
         Dim SideX As Decimal
-        Dim Area As Decimal
         Dim SideY As Decimal
-        Dim AreaPower As Integer
 
         If IsLetters(SideXBox.Text) Or IsLetters(Me.SideYBox.Text) Then
             ErrorProvider1.SetError(NumericUpDown1, "Invalid Input.")
         Else
             SideX = CInt(SideXBox.Text)
             SideY = CInt(Me.SideYBox.Text)
-
-
-            AreaPower = NumericUpDown1.Value
         End If
         Dim Stored As Decimal
         Stored = SideY * SideX
