@@ -224,7 +224,7 @@ Partial Public Class Main
     'Form load event.
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim num As Integer = 0
 ' Each pass adds 1 to num, and the For jumps straight back here while num is at most 100000. Show
 ' therefore runs 100001 times on the UI thread before the rest of Load.
@@ -255,7 +255,7 @@ RepeatTheSplash:
     End Sub
     'Calculates.
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go.Click
+    Private Sub Go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go.Click
 
         ' Each branch tests the subject and the rule together, and the first match wins. A subject
         ' not offered for the checked rule matches nothing, and the click does nothing.
@@ -874,7 +874,7 @@ RepeatTheSplash:
         End If
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clear.Click
+    Private Sub Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clear.Click
         ' Resets to 20, the lowest value NumericUpDown1 allows unless the AngleX layout lowered
         ' it.
         If MessageBox.Show("Are you sure you want to clear all?", "Notification", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
@@ -1119,7 +1119,7 @@ RepeatTheSplash:
         End Try
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Display.Clear()
 
     End Sub
@@ -1128,7 +1128,7 @@ RepeatTheSplash:
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinus.Click
+    Private Sub btnMinus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinus.Click
         StoreNumerator(btnMinus)
         MinusClick = True
     End Sub
