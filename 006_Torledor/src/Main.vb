@@ -342,7 +342,7 @@ RepeatTheSplash:
     ''' </summary>
     Sub SideX_Cosine()
         Dim sides As Integer 'Variable to store values from both sidex and sidey boxes and later used as exempt their powers
-        Dim SideX As Integer
+        Dim SideZ As Integer
         Dim SideY As Integer 'Declares a variable to contain the numeric value of text box SideY.
         Dim Radians As Decimal
         'Initializes a variable to store the radians of the values.
@@ -354,10 +354,10 @@ RepeatTheSplash:
             ' number, so 2.5 becomes 2. When letters are found, both sides stay 0 and the answer
             ' shown is 0 cm.
             SideY = SideYBox.Text 'The value of SideY.
-            SideX = AreaBox.Text 'The value of SideZ.
+            SideZ = AreaBox.Text 'The value of SideZ.
         End If
-        sides = Math.Pow(SideY, 2) + Math.Pow(SideX, 2) 'This is the variable that holds the values for both sides' powers... 
-        Dim Total As Integer = 2 * (SideY * SideX)
+        sides = Math.Pow(SideY, 2) + Math.Pow(SideZ, 2) 'This is the variable that holds the values for both sides' powers... 
+        Dim Total As Integer = 2 * (SideY * SideZ)
         Radians = ToRadians(NumericUpDown1.Value) 'Returns the radian of the given angle.
         ' Fixer is not applied here, so AnswerBox shows the full Decimal.
         Ans = Math.Sqrt(sides - Total * Math.Cos(Radians))
@@ -370,7 +370,7 @@ RepeatTheSplash:
     ''' </summary>
     Sub SideY_Cosine()
         Dim SideX As Integer
-        Dim SideY As Integer
+        Dim SideZ As Integer
 
         Dim StoreBothSides As Integer 'Variable to store values from both sidex and sidey boxes and later used as exempt their powers
 
@@ -389,9 +389,9 @@ RepeatTheSplash:
             Status.Text = "Letters found."
         Else
             SideX = SideXBox.Text 'The value of SideX.
-            SideY = AreaBox.Text 'The value of SideZ.
-            StoreBothSides = Math.Pow(SideX, 2) + Math.Pow(SideY, 2) 'Stores both the power values of side provided.
-            Dim Others As Integer = 2 * (SideX * SideY)
+            SideZ = AreaBox.Text 'The value of SideZ.
+            StoreBothSides = Math.Pow(SideX, 2) + Math.Pow(SideZ, 2) 'Stores both the power values of side provided.
+            Dim Others As Integer = 2 * (SideX * SideZ)
             Radians = ToRadians(NumericUpDown1.Value) 'Returns the radian of the given angle.
             Ans = Math.Sqrt(StoreBothSides - Others * Math.Cos(Radians))
             AnswerBox.Text = Ans & " cm"
@@ -435,7 +435,7 @@ RepeatTheSplash:
         Dim SideY As Integer = 0
         Dim Division As Decimal
         Dim AreaDivision As Decimal
-        Dim AreaZ As Integer = 0
+        Dim SideZ As Integer = 0
         Dim STORE As Decimal
         Dim DIVIDEND As Decimal
         Dim SidexPower As Integer
@@ -448,17 +448,17 @@ RepeatTheSplash:
         Else
             SideX = SideXBox.Text
             SideY = SideYBox.Text
-            AreaZ = AreaBox.Text
+            SideZ = AreaBox.Text
 
         End If
 
 
-        AreaDivision = AreaZ
+        AreaDivision = SideZ
         Division = SideY
         SidexPower = Math.Pow(SideX, 2)
 
         SideyPower = Math.Pow(SideY, 2)
-        SidezPower = Math.Pow(AreaZ, 2)
+        SidezPower = Math.Pow(SideZ, 2)
         STORE = SideyPower + SidezPower
         DIVIDEND = SidexPower - STORE
 
@@ -498,10 +498,10 @@ RepeatTheSplash:
             SideX = CInt(SideXBox.Text) 'The value of SideX.
             SideY = CInt(SideYBox.Text) 'The value of SideY
         End If
-        Dim Produce As Double
-        Produce = Math.Sin(ToRadians(NumericUpDown2.Value))
-        Dim Produce2 As Decimal = SideX * Produce
-        Dim DIV As Decimal = Produce2 / SideY
+        Dim SineA As Double
+        SineA = Math.Sin(ToRadians(NumericUpDown2.Value))
+        Dim Dividend As Decimal = SideX * SineA
+        Dim DIV As Decimal = Dividend / SideY
         ' A ratio above 1 makes Asin return NaN, and ToDegrees throws when converting that to
         ' Decimal. A zero SideY throws at the division above.
         Ans = Math.Round(ToDegrees(Math.Asin(DIV)), 0)
@@ -531,10 +531,10 @@ RepeatTheSplash:
             SideX = CInt(SideXBox.Text) 'The value of SideX.
             SideY = CInt(SideYBox.Text) 'The value of SideY
         End If
-        Dim Produce As Double
-        Produce = Math.Sin(ToRadians(NumericUpDown2.Value))
-        Dim Produce2 As Decimal = SideY * Produce
-        Dim DIV As Decimal = Produce2 / SideX
+        Dim SineA As Double
+        SineA = Math.Sin(ToRadians(NumericUpDown2.Value))
+        Dim Dividend As Decimal = SideY * SineA
+        Dim DIV As Decimal = Dividend / SideX
         ' Ratios of 1 or more are caught before Asin. Exactly 1, a 90-degree angle, is also
         ' reported as invalid.
         If DIV >= 1 Then
@@ -548,20 +548,19 @@ RepeatTheSplash:
     ''' and B from NumericUpDown1. Example: y = 10, A = 30 and B = 90 give 5 cm.
     ''' </summary>
     Sub SideX_Sine()
-        Dim SIDENULL As Decimal
+        Dim SideY As Decimal
 
         If IsLetters(SideYBox.Text) Then
             ErrorProvider1.SetError(NumericUpDown1, "Invalid Input.")
         Else
             ' Read as a Decimal, the side keeps its fraction, unlike the Integer reads in the
             ' cosine routines.
-            SIDENULL = SideYBox.Text
+            SideY = SideYBox.Text
         End If
 
-        Dim PossibleTypingError As Decimal
-        PossibleTypingError = Math.Sin(ToRadians(NumericUpDown2.Value)) * SIDENULL
-        Dim Producer As Decimal = Math.Round(PossibleTypingError / Math.Sin(ToRadians(NumericUpDown1.Value)), CInt(Form3.DecimalsUpDown.Value))
-        Ans = Producer
+        Dim Dividend As Decimal
+        Dividend = Math.Sin(ToRadians(NumericUpDown2.Value)) * SideY
+        Ans = Math.Round(Dividend / Math.Sin(ToRadians(NumericUpDown1.Value)), CInt(Form3.DecimalsUpDown.Value))
         If Ans < 0 Then
             Ans = Ans / -1
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals in Configuration window then, Click Save Settings; Click Calculate again."
@@ -577,17 +576,17 @@ RepeatTheSplash:
     ''' NumericUpDown2.
     ''' </summary>
     Sub SideY_Sine()
-        Dim SIDEY As Decimal
-        Dim PossibleTypingError As Decimal
+        Dim SideX As Decimal
+        Dim Dividend As Decimal
         If IsLetters(SideXBox.Text) Or IsLetters(AreaBox.Text) Then
             MessageBox.Show("Please enter your values in the box.", "Notification", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            SIDEY = SideXBox.Text
+            SideX = SideXBox.Text
         End If
-        PossibleTypingError = Math.Sin(ToRadians(NumericUpDown1.Value)) * SIDEY
+        Dividend = Math.Sin(ToRadians(NumericUpDown1.Value)) * SideX
         ' NumericUpDown2 can be 0, and sin 0 makes this quotient infinite. Storing that in the
         ' Decimal Ans throws OverflowException.
-        Ans = Math.Round(PossibleTypingError / Math.Sin(ToRadians(NumericUpDown2.Value)), CInt(Form3.DecimalsUpDown.Value))
+        Ans = Math.Round(Dividend / Math.Sin(ToRadians(NumericUpDown2.Value)), CInt(Form3.DecimalsUpDown.Value))
         If Ans < 0 Then
             Ans = Ans / -1
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals in Configuration window then, Click Save Settings; Click Calculate again."
@@ -602,18 +601,18 @@ RepeatTheSplash:
     ''' Inverts the relation in Area_Area, y = Area / (x * sin angle), rounded to Fixer digits.
     ''' </summary>
     Sub SideY_Area()
-        Dim AreaBox As Decimal
+        Dim Area As Decimal
         Dim SideX As Decimal
         If IsLetters(SideXBox.Text) Or IsLetters(Me.AreaBox.Text) Then
             ErrorProvider1.SetError(NumericUpDown1, "Invalid Input.")
         Else
             ' CInt rounds any fraction, with halves going to the even number.
             SideX = CInt(SideXBox.Text)
-            AreaBox = CInt(Me.AreaBox.Text)
+            Area = CInt(Me.AreaBox.Text)
         End If
         Dim Variation As Decimal = Math.Sin(ToRadians(NumericUpDown1.Value)) * SideX
 
-        Ans = Math.Round(AreaBox / Variation, CInt(Fixer.Value))
+        Ans = Math.Round(Area / Variation, CInt(Fixer.Value))
         If Ans < 0 Then
             Ans = Ans / -1
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals then, Click Calculate again."
@@ -672,9 +671,9 @@ RepeatTheSplash:
             Area = CInt(AreaBox.Text)
 
         End If
-        Dim Power As Integer
-        Power = SideY * SideX
-        Answer = Area / Power
+        Dim Product As Integer
+        Product = SideY * SideX
+        Answer = Area / Product
         ' A ratio above 1 has no Asin and is reported instead. A zero product throws at the
         ' Decimal division above.
         If Answer > 1 Then
@@ -688,21 +687,21 @@ RepeatTheSplash:
     ''' x = Area / (y * sin angle). In this area routine, letters skip the calculation entirely.
     ''' </summary>
     Sub SideX_Area()
-        Dim OtherFuncs As Decimal
-        Dim Sides As Integer
+        Dim Area As Decimal
+        Dim SideY As Integer
         If IsLetters(SideYBox.Text) Or IsLetters(AreaBox.Text) Then
             ErrorProvider1.SetError(NumericUpDown1, "Invalid Input.")
         Else
             ' Int32.Parse does not round, so a side like 2.5 throws FormatException, while CInt on
             ' the next line rounds.
-            Sides = Int32.Parse(SideYBox.Text)
-            OtherFuncs = CInt(AreaBox.Text)
+            SideY = Int32.Parse(SideYBox.Text)
+            Area = CInt(AreaBox.Text)
             ErrorProvider1.Clear()
-            Dim Sidex As Decimal
-            Sidex = Math.Sin(ToRadians(NumericUpDown1.Value)) * Sides
+            Dim Variation As Decimal
+            Variation = Math.Sin(ToRadians(NumericUpDown1.Value)) * SideY
 
 
-            Ans = Math.Round(OtherFuncs / Sidex, CInt(Fixer.Value))
+            Ans = Math.Round(Area / Variation, CInt(Fixer.Value))
 
             If Ans < 0 Then
                 Ans = Ans / -1
@@ -724,7 +723,7 @@ RepeatTheSplash:
     ''' gives 10, and SideX_Area with area 10, y = 5 and 30 degrees gives back 4.
     ''' </summary>
     Sub Area_Area()
-        Dim Whole As Decimal
+        Dim Area As Decimal
         Dim SideX As Decimal
         Dim SideY As Decimal
 
@@ -734,18 +733,18 @@ RepeatTheSplash:
             SideX = CInt(SideXBox.Text)
             SideY = CInt(Me.SideYBox.Text)
         End If
-        Dim Stored As Decimal
-        Stored = SideY * SideX
+        Dim Product As Decimal
+        Product = SideY * SideX
         ' Rounded to Fixer digits, which range from 0 to 9 with a designer default of 9.
-        Whole = Math.Round(Stored * Math.Sin(ToRadians(NumericUpDown1.Value)), CInt(Fixer.Value))
+        Area = Math.Round(Product * Math.Sin(ToRadians(NumericUpDown1.Value)), CInt(Fixer.Value))
 
-        If Whole < 0 Then
-            Whole = Whole / -1
+        If Area < 0 Then
+            Area = Area / -1
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals then, Click Calculate again."
-            AnswerBox.Text = Whole & " cm^2"
+            AnswerBox.Text = Area & " cm^2"
         Else
             Label9.Text = "NOTE: You can tune the decimals of your answer" & vbNewLine & "using the control labeled Decimals then, Click Calculate again."
-            AnswerBox.Text = Whole & " cm^2"
+            AnswerBox.Text = Area & " cm^2"
         End If
     End Sub
     'Event Resets.
