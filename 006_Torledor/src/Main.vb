@@ -20,7 +20,7 @@ Partial Public Class Main
         ' And binds tighter than Or, so the Subjects.bat test pairs only with the angle test. Text
         ' in either side box enters this branch whatever the file says. The sine and cosine
         ' handlers use the same condition.
-        If SideXBox.TextLength > 0 Or SideYBox.TextLength > 0 Or Convert.ToDouble(NumericUpDown1.Value) > 20 And IO.File.Exists("c:\Program Files\Torledor\Trigbase\Subjects.bat") = False Then
+        If SideXBox.TextLength > 0 Or SideYBox.TextLength > 0 Or NumericUpDown1.Value > 20 And IO.File.Exists("c:\Program Files\Torledor\Trigbase\Subjects.bat") = False Then
             ClearNote.Show()
             ' Clearing a box that holds text raises its TextChanged, which re-enables the other
             ' inputs and sets Status to "Enter values". The Status and Enabled lines below must
@@ -83,7 +83,7 @@ Partial Public Class Main
         Label6.Text = "Sin<A>"
         Label4.Text = "Sin<B>"
         NumericUpDown2.Visible = SineRadio.Checked
-        If SideXBox.TextLength > 0 Or SideYBox.TextLength > 0 Or Convert.ToDouble(NumericUpDown1.Value) > 20 And IO.File.Exists("c:\Program Files\Torledor\Trigbase\Subjects.bat") = False Then
+        If SideXBox.TextLength > 0 Or SideYBox.TextLength > 0 Or NumericUpDown1.Value > 20 And IO.File.Exists("c:\Program Files\Torledor\Trigbase\Subjects.bat") = False Then
             ClearNote.Show()
             SideYBox.Clear()
             SideXBox.Clear()
@@ -138,7 +138,7 @@ Partial Public Class Main
         ComboBox1.Items.Remove("Area")
         Label6.Text = "SideZ:"
         Label4.Text = "Cos<X>"
-        If SideXBox.TextLength > 0 Or SideYBox.TextLength > 0 Or Convert.ToDouble(NumericUpDown1.Value) > 20 And IO.File.Exists("c:\Program Files\Torledor\Trigbase\Subjects.bat") = False Then
+        If SideXBox.TextLength > 0 Or SideYBox.TextLength > 0 Or NumericUpDown1.Value > 20 And IO.File.Exists("c:\Program Files\Torledor\Trigbase\Subjects.bat") = False Then
             ClearNote.Show()
             SideYBox.Clear()
             SideXBox.Clear()
