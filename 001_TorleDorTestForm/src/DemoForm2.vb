@@ -7,12 +7,11 @@ Public Class DemoForm2
     Private _triangleService As ITriangleService
     ''' <summary>
     ''' These three fields persist across mode switches. The area path sets only _theorem, so
-    ''' _knownValues keeps whatever the last sine or cosine choice left in it. Each starts as the
-    ''' enum member with value 0.
+    ''' _triangleProperties keeps whatever the last sine or cosine choice left in it.
     ''' </summary>
-    Private _mathRule As MathRule = 0
-    Private _theorem As Theorem = 0
-    Private _knownValues As RequestParameters = 0
+    Private _mathRule As MathRule = MathRule.None
+    Private _theorem As Theorem = Theorem.None
+    Private _triangleProperties As RequestParameters = RequestParameters.None
 
     Public Sub New()
 
@@ -366,12 +365,12 @@ Public Class DemoForm2
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "b, a, B"
                 _theorem = Theorem.SideSideAngle
-                _knownValues = RequestParameters.BAB
+                _triangleProperties = RequestParameters.BAB
                 Me.SetTextBoxLabels("side b", "side a", "angle B")
 
             Case "c, a, C"
                 _theorem = Theorem.SideSideAngle
-                _knownValues = RequestParameters.CAC
+                _triangleProperties = RequestParameters.CAC
                 Me.SetTextBoxLabels("side c", "side a", "angle C")
 
         End Select
@@ -381,12 +380,12 @@ Public Class DemoForm2
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, b, A"
                 _theorem = Theorem.SideSideAngle
-                _knownValues = RequestParameters.ABA
+                _triangleProperties = RequestParameters.ABA
                 Me.SetTextBoxLabels("side a", "side b", "angle A")
 
             Case "c, b, C"
                 _theorem = Theorem.SideSideAngle
-                _knownValues = RequestParameters.CBC
+                _triangleProperties = RequestParameters.CBC
                 Me.SetTextBoxLabels("side c", "side b", "angle C")
 
         End Select
@@ -396,12 +395,12 @@ Public Class DemoForm2
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, c, A"
                 _theorem = Theorem.SideSideAngle
-                _knownValues = RequestParameters.ACA
+                _triangleProperties = RequestParameters.ACA
                 Me.SetTextBoxLabels("side a", "side c", "angle A")
 
             Case "b, c, B"
                 _theorem = Theorem.SideSideAngle
-                _knownValues = RequestParameters.BCB
+                _triangleProperties = RequestParameters.BCB
                 Me.SetTextBoxLabels("side b", "side c", "angle B")
 
         End Select
@@ -412,12 +411,12 @@ Public Class DemoForm2
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "b, A, B"
                 _theorem = Theorem.SideAngleAngle
-                _knownValues = RequestParameters.BAB
+                _triangleProperties = RequestParameters.BAB
                 Me.SetTextBoxLabels("side b", "angle A", "angle B")
 
             Case "c, A, C"
                 _theorem = Theorem.SideAngleAngle
-                _knownValues = RequestParameters.CAC
+                _triangleProperties = RequestParameters.CAC
                 Me.SetTextBoxLabels("side c", "angle A", "angle C")
 
         End Select
@@ -428,12 +427,12 @@ Public Class DemoForm2
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, B, A"
                 _theorem = Theorem.SideAngleAngle
-                _knownValues = RequestParameters.ABA
+                _triangleProperties = RequestParameters.ABA
                 Me.SetTextBoxLabels("side a", "angle B", "angle A")
 
             Case "c, B, C"
                 _theorem = Theorem.SideAngleAngle
-                _knownValues = RequestParameters.CBC
+                _triangleProperties = RequestParameters.CBC
                 Me.SetTextBoxLabels("side c", "angle B", "angle C")
 
         End Select
@@ -445,12 +444,12 @@ Public Class DemoForm2
         Select Case Me.cbSinParam.SelectedItem.ToString()
             Case "a, C, A"
                 _theorem = Theorem.SideAngleAngle
-                _knownValues = RequestParameters.ACA
+                _triangleProperties = RequestParameters.ACA
                 Me.SetTextBoxLabels("side a", "angle C", "angle A")
 
             Case "b, C, B"
                 _theorem = Theorem.SideAngleAngle
-                _knownValues = RequestParameters.BCB
+                _triangleProperties = RequestParameters.BCB
                 Me.SetTextBoxLabels("side b", "angle C", "angle B")
 
         End Select
@@ -469,8 +468,8 @@ Public Class DemoForm2
                 Case "Side A"
                     _theorem = Theorem.SideAngleSide
                     ' The labels ask for side c, angle A and side b, in that order, for this
-                    ' known-values flag.
-                    _knownValues = RequestParameters.CAB
+                    ' RequestParameters value.
+                    _triangleProperties = RequestParameters.CAB
                     ' The angle is the one between the two entered sides, and it is always entered
                     ' in the middle box.
                     Me.SetTextBoxLabels("side c", "angle A", "side b")
@@ -484,7 +483,7 @@ Public Class DemoForm2
             Select Case Me.cbTriangleProperties.SelectedItem.ToString()
                 Case "Side B"
                     _theorem = Theorem.SideAngleSide
-                    _knownValues = RequestParameters.ABC
+                    _triangleProperties = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "angle B", "side c")
             End Select
         End If
@@ -497,7 +496,7 @@ Public Class DemoForm2
             Select Case Me.cbTriangleProperties.SelectedItem.ToString()
                 Case "Side C"
                     _theorem = Theorem.SideAngleSide
-                    _knownValues = RequestParameters.BCA
+                    _triangleProperties = RequestParameters.BCA
                     Me.SetTextBoxLabels("side b", "angle C", "side a")
             End Select
         End If
@@ -512,17 +511,17 @@ Public Class DemoForm2
                 ' angle anyway.
                 Case "Angle A"
                     _theorem = Theorem.SideSideSide
-                    _knownValues = RequestParameters.ABC
+                    _triangleProperties = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "side b", "side c")
 
                 Case "Angle B"
                     _theorem = Theorem.SideSideSide
-                    _knownValues = RequestParameters.ABC
+                    _triangleProperties = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "side b", "side c")
 
                 Case "Angle C"
                     _theorem = Theorem.SideSideSide
-                    _knownValues = RequestParameters.ABC
+                    _triangleProperties = RequestParameters.ABC
                     Me.SetTextBoxLabels("side a", "side b", "side c")
             End Select
         End If
@@ -622,12 +621,12 @@ Public Class DemoForm2
             parameters(2) = Double.Parse(Me.txtBox_Z.Text)
 
             'new request
-            Dim myRequest As New Request(_mathRule, _theorem, _knownValues, parameters)
+            Dim myRequest As New Request(_mathRule, _theorem, _triangleProperties, parameters)
 
             'pass request to solveTriangle 
             _triangleService.SolveTriangle(myRequest)
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
@@ -650,7 +649,7 @@ Public Class DemoForm2
             Me.lbl_Answer_AngleC.Text = e.Solution.Items(0).Angle_C.ToString
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -675,7 +674,7 @@ Public Class DemoForm2
                 Me.lbl_Answer_AngleC2.Text = e.Solution.Items(1).Angle_C.ToString
 
             Catch ex As Exception
-                MessageBox.Show(ex.Message.ToString())
+                MessageBox.Show(ex.Message)
             End Try
 
 
