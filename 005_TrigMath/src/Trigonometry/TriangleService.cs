@@ -378,10 +378,10 @@ namespace TrigMath.Trigonometry
         /// </summary>
         public static Triangle SolveTriangle_SAA_SideC1(double sideA, double degreesC, double degreesA)
         {
-            double sideB = CalcMissingDegree(degreesA, degreesC);
-            double angleB = SineTheorem.CalcLngthSide_B(sideA, sideB, degreesA);
-            double angleC = SineTheorem.CalcLngthSide_C(sideA, degreesC, degreesA);
-            Triangle solvedTriangle = new Triangle(sideA, angleB, angleC, degreesA, sideB, degreesC);
+            double degreesB = CalcMissingDegree(degreesA, degreesC);
+            double sideB = SineTheorem.CalcLngthSide_B(sideA, degreesB, degreesA);
+            double sideC = SineTheorem.CalcLngthSide_C(sideA, degreesC, degreesA);
+            Triangle solvedTriangle = new Triangle(sideA, sideB, sideC, degreesA, degreesB, degreesC);
             return solvedTriangle;
         }
 
