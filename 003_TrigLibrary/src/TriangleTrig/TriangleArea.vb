@@ -71,10 +71,9 @@ Public Class TriangleArea
                                         ByVal oppositeAngle As Double, _
                                         ByVal adjacentAngle As Double) As Double
         ' Example: 30 and 45 give angleC 105.
-        Dim easeOfReadability As Double = oppositeAngle + adjacentAngle
+        Dim angleC As Double = 180 - (oppositeAngle + adjacentAngle)
         ' area = side²·sin C·sin(oppositeAngle)/(2·sin(adjacentAngle)), so the side is opposite
         ' adjacentAngle. Example: side 10, angles 30 and 45 give about 34.15.
-        Dim angleC As Double = 180 - easeOfReadability
 
         'requires a little more math first
         Dim area As Double = ((adjacentSide * adjacentSide) * TrigHelper.GetSine(angleC) _

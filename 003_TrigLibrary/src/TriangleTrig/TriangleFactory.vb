@@ -84,10 +84,7 @@ Public NotInheritable Class TriangleFactory
                                          ByVal angleC As Double) As ITriangle
 
         ' No reordering. Arguments are used in the order given.
-        Dim t As ITriangle = _
-            New Triangle(sideA, sideB, sideC, angleA, angleB, angleC)
-
-        Return t
+        Return New Triangle(sideA, sideB, sideC, angleA, angleB, angleC)
     End Function
 #End Region
 End Class
