@@ -28,10 +28,10 @@ Public Class CosineRuleTest
         expectedSolution.Attach(New Triangle(5.56776, 5, 6, 60, 51.0517, 68.9483))
         ' Under SAS_CAB these are side c = 6, angle A = 60°, side b = 5. a² = 25 + 36 − 2·5·6·cos
         ' 60° = 31, so a = √31 ≈ 5.56776.
-        Dim angles() As Double = {6, 60, 5}
+        Dim knownValues() As Double = {6, 60, 5}
         'Act
         AddHandler _cosineSolutionHelper.SolvingShape, AddressOf SolutionEventHandler
-        _cosineSolutionHelper.SolveShape(Theorem.SideAngleSide, RequestParameters.CAB, angles)
+        _cosineSolutionHelper.SolveShape(Theorem.SideAngleSide, RequestParameters.CAB, knownValues)
         'Assert
         Assert.AreEqual(expectedSolution.Items, _eventSolution.Items)
         ' Two sides and the included angle fix one triangle, so exactly one item is expected.
@@ -43,10 +43,10 @@ Public Class CosineRuleTest
         'Arrange
         Dim expectedSolution As New Solution()
         expectedSolution.Attach(New Triangle(4, 5, 6, 41.4096, 55.7711, 82.8193))
-        Dim angles() As Double = {4, 5, 6}
+        Dim knownValues() As Double = {4, 5, 6}
         'Act
         AddHandler _cosineSolutionHelper.SolvingShape, AddressOf SolutionEventHandler
-        _cosineSolutionHelper.SolveShape(Theorem.SideSideSide, RequestParameters.ABC, angles)
+        _cosineSolutionHelper.SolveShape(Theorem.SideSideSide, RequestParameters.ABC, knownValues)
         'Assert
         Assert.AreEqual(expectedSolution.Items, _eventSolution.Items)
         Assert.That(_eventSolution.Items.Count, [Is].EqualTo(1))
